@@ -75,7 +75,7 @@ Public Class Form1
         Dim nSerialize As New XmlSerializer(GetType(nameClass))
 
         ' Must match the path written in Button1_Click; the file has to exist before READ works.
-        reader = New StreamReader("c:\test.xml")
+        reader = New StreamReader("C:\test.xml")
         nClass = CType(nSerialize.Deserialize(reader), nameClass)
         reader.Close()
 
