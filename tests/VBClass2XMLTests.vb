@@ -42,6 +42,9 @@ Public Class VBClass2XMLTests
 
     <Fact>
     Sub ReadShowsTheNamesThatWriteWrote()
+        Press(form, "Button2")
+        Assert.Contains("test.xml", form.Controls("Label4").Text)
+
         TypeNames("山田", "", "やまだ")
         Press(form, "Button1")
         Press(form, "Button2")

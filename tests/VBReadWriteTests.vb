@@ -35,12 +35,18 @@ Public Class VBReadWriteTests
 
     <Fact>
     Sub ReadPutsTheFileLinesAndPathIntoTheTextBoxes()
-        File.WriteAllText(textFile, "line one" & vbLf & "line two")
+        File.WriteAllText(textFile, "line one" & vbCrLf & "line two" & vbCrLf)
         form.OpenFileDialog1.FileName = textFile
         Answer(True)
         Press(form, "Button1")
-        Assert.Equal("line one" & vbCrLf & "line two" & vbCrLf, form.Controls("TextBox2").Text)
+        Assert.Equal("line one" & vbCrLf & "line two", form.Controls("TextBox2").Text)
         Assert.Equal(textFile, form.Controls("TextBox1").Text)
+
+        ' Written back unchanged, the text makes the same file.
+        form.SaveFileDialog1.FileName = textFile & ".copy"
+        Answer(True)
+        Press(form, "Button2")
+        Assert.Equal(File.ReadAllText(textFile), File.ReadAllText(textFile & ".copy"))
     End Sub
 
     <Fact>

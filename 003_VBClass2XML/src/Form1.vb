@@ -74,8 +74,14 @@ Public Class Form1
 
         Dim nSerialize As New XmlSerializer(GetType(nameClass))
 
-        ' Must match the path written in Button1_Click; the file has to exist before READ works.
-        reader = New StreamReader("C:\test.xml")
+        ' Must match the path written in Button1_Click; a missing file (no WRITE yet) is shown in
+        ' Label4.
+        Try
+            reader = New StreamReader("C:\test.xml")
+        Catch ex As FileNotFoundException
+            Label4.Text = ex.Message
+            Exit Sub
+        End Try
         nClass = CType(nSerialize.Deserialize(reader), nameClass)
         reader.Close()
 

@@ -25,9 +25,10 @@ Public Class Form1
         End If
         FileOpen(1, TempFile, OpenMode.Input)
         Do While Not EOF(1)
-            ' LineInput drops each line break, so CRLF is added back; the last line gets one even
-            ' if the file had none.
-            TempLine = LineInput(1) + vbCrLf
+            ' LineInput drops each line break, so CRLF is added back between lines; WRITE ends the
+            ' last line.
+            TempLine = LineInput(1)
+            If Not EOF(1) Then TempLine = TempLine + vbCrLf
             TempContent = TempContent + TempLine
         Loop
         ' With no arguments, FileClose closes every file opened by FileOpen.
@@ -48,7 +49,7 @@ Public Class Form1
             Exit Sub
         End If
         FileOpen(1, TempFile, OpenMode.Output)
-        ' PrintLine writes another line break after the text.
+        ' PrintLine ends the text with a line break.
         PrintLine(1, TextBox2.Text)
         FileClose()
 
