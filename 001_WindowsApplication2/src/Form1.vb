@@ -21,13 +21,13 @@ Public Class Form1
     ' parent of a given window might have children 
     ' no seriously, read the help thing
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        Dim t As New Form1
+        Dim child As New Form1
 
         ' There, thats all you have to do!!!!!!!!!!
-        AddOwnedForm(t)
+        AddOwnedForm(child)
         ' Owned before shown: the new window stays above this one and minimizes and closes with
         ' it.
-        t.Show()
+        child.Show()
     End Sub
 
     Private Sub Form1_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing
