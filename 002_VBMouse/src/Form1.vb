@@ -12,10 +12,8 @@ Public Class Form1
     Handles Button1.Click, Button2.Click, Button3.Click
         Dim x As Integer
         Dim y As Integer
-        Dim sa As String = "X座標："
-        Dim sa1 As String = "Y座標："
-        Dim sb As String = vbNewLine
-        Dim c As New Point(0, 0)
+        Dim xCaption As String = "X座標："
+        Dim yCaption As String = "Y座標："
 
         ' ToString includes each button's Text, so the three texts must stay distinct or
         ' clicks fall to the first matching case.
@@ -24,14 +22,14 @@ Public Class Form1
                 x = Cursor.Position.X
                 y = Cursor.Position.Y
                 ' Pointer at (120, 45) shows "X座標：120" over "Y座標：45".
-                Label1.Text = sa & x.ToString & sb & sa1 & y.ToString
+                Label1.Text = xCaption & x.ToString & vbNewLine & yCaption & y.ToString
             Case Button2.ToString
-                Cursor.Position = c
+                Cursor.Position = New Point(0, 0)
                 ' Read back after moving, so the label shows where the pointer actually
                 ' landed.
                 x = Cursor.Position.X
                 y = Cursor.Position.Y
-                Label1.Text = sa & x.ToString & sb & sa1 & y.ToString
+                Label1.Text = xCaption & x.ToString & vbNewLine & yCaption & y.ToString
             Case Button3.ToString
                 Label1.Text = ""
         End Select
