@@ -85,8 +85,8 @@ Public Class Form1
         nClass = CType(nSerialize.Deserialize(reader), nameClass)
         reader.Close()
 
-        nameStr1 = "名前（姓）：" & nClass.clsFName & Chr(13) & Chr(10)
-        nameStr2 = "名前（名）：" & nClass.clsLName & Chr(13) & Chr(10)
+        nameStr1 = "名前（姓）：" & nClass.clsFName & vbCrLf
+        nameStr2 = "名前（名）：" & nClass.clsLName & vbCrLf
         nameStr3 = "名前（ひらがな）：" & nClass.clsHName
 
         Label4.Text = nameStr1 & nameStr2 & nameStr3
